@@ -14,7 +14,10 @@ Public Class frmMain
         Dim strLastName As String
 
         'Set variables to text box values
-        decInches = txtInches.Text
+        If Not Double.TryParse(txtInches.Text, decInches) Then
+            MessageBox.Show("Please enter the inches as a number.", Me.Text)
+            Exit Sub
+        End If
         strFirstName = txtFirstName.Text
         strLastName = txtLastName.Text
 

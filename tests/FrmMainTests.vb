@@ -47,6 +47,28 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ConvertAsksForANumberWhenInchesIsNotOne()
+        Dim dialog As String = Nothing
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler closer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    If TypeOf open IsNot frmMain Then
+                        dialog = open.Text
+                        closer.Stop()
+                        open.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        closer.Start()
+        Using form = ClickConvert("", "Ada", "Lovelace")
+            Assert.Equal("Conversion Calculator", dialog)
+            Assert.Equal("", form.txtCentimeters.Text)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("Ada", "Ada Lovelace")>
     <InlineData("", " Lovelace")>
