@@ -6,15 +6,15 @@ Public Class frmMain
     Private Sub btnConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert.Click
 
         'Declare constants
-        Const decCENTIMETERS_PER_INCH = 2.54
+        Const dblCENTIMETERS_PER_INCH = 2.54
 
         'Declare variables
-        Dim decInches As Double
+        Dim dblInches As Double
         Dim strFirstName As String
         Dim strLastName As String
 
         'Set variables to text box values
-        If Not Double.TryParse(txtInches.Text, decInches) Then
+        If Not Double.TryParse(txtInches.Text, dblInches) Then
             MessageBox.Show("Please enter the inches as a number.", Me.Text)
             Exit Sub
         End If
@@ -22,7 +22,7 @@ Public Class frmMain
         strLastName = txtLastName.Text
 
         'Set text boxes to variable values
-        txtCentimeters.Text = decInches * decCENTIMETERS_PER_INCH
+        txtCentimeters.Text = dblInches * dblCENTIMETERS_PER_INCH
         ' A space is always added, so an empty first name leaves a leading space.
         txtFullName.Text = strFirstName & " " & strLastName
 
